@@ -116,7 +116,7 @@ Partial Public Class Bienvenue
                         ' Port 587 together with EnableSsl means SmtpClient upgrades the
                         ' connection with STARTTLS. SmtpClient has no implicit-TLS mode, so
                         ' changing the port alone would not work.
-                        Dim SmtpMail As New SmtpClient("smtp.live.com", 587)
+                        Dim SmtpMail As New SmtpClient(My.Settings.ZENRETIX_SM_Serveur_SMTP, 587)
                         SmtpMail.EnableSsl = True  'N'oubliez pas cette ligne sinon ça ne fonctionne pas
                         SmtpMail.Credentials = New NetworkCredential("expediteur@editeur.example", "<MOT_DE_PASSE_SMTP>")
                         ' Send is synchronous and runs on the UI thread, so the form is
@@ -165,7 +165,7 @@ Partial Public Class Bienvenue
                         End If
                         'remplissage de l'objet
                         .To.Add(New System.Net.Mail.MailAddress("support@editeur.example", "Rapport d'installation (Installation)"))
-                        Dim SmtpMail As New SmtpClient("smtp.live.com", 587)
+                        Dim SmtpMail As New SmtpClient(My.Settings.ZENRETIX_SM_Serveur_SMTP, 587)
                         SmtpMail.EnableSsl = True  'N'oubliez pas cette ligne sinon ça ne fonctionne pas
                         SmtpMail.Credentials = New NetworkCredential("expediteur@editeur.example", "<MOT_DE_PASSE_SMTP>")
                         SmtpMail.Send(Rapport_d_installation_installation)
@@ -333,7 +333,7 @@ Partial Public Class Bienvenue
                             message_utilisateur.From = New System.Net.Mail.MailAddress(Me.TextBox_mail.Text)
                             message_utilisateur.Body = "INFORMATIONS CONCERNANT L'INSCRIPTION:" & vbCrLf & vbCrLf & "Nom: " & Me.TextBox_nom.Text & vbCrLf & "Prénom: " & Me.TextBox_prenom.Text & vbCrLf & "Version de Windows utilisée: " & Me.ComboBox_version_windows.Text & vbCrLf & "Optique d'utilisation: " & MaskedTextBox2.Text & vbCrLf & "Autorisation e-mailing: " & MaskedTextBox1.Text & vbCrLf & "A connu(e) EvroZa depuis: " & Me.ComboBox_Vousetnous.Text & " >Plus précisément: " & Me.TextBox_vousnous_plus.Text & vbCrLf & vbCrLf & vbCrLf & "INFORMATIONS CLIENT COMPLEMENTAIRES:" & vbCrLf & vbCrLf & "Version de l'application: " & String.Format("{0}", My.Application.Info.Version.ToString()) & vbCrLf & vbCrLf & "Envoyé par: [ " & Me.TextBox_mail.Text & " ]" & vbCrLf & "Clé produit enregistrée: [ " & My.Settings.ZENRETIX_SM_Licence_utilisation & " ]" & vbCrLf & "Adresse IP: [ " & SourceIP & " ]" & vbCrLf & "ID utilisateur temporaire: [ " & JourHeure2 & " ]" & vbCrLf & vbCrLf & "Inscription: Depuis écran de premier paramétrage" 'Ajout du corps de l'e-mail
                             message_utilisateur.To.Add(New System.Net.Mail.MailAddress("totalcare@editeur.example", "Inscription ZENRETIX Total Care"))
-                            Dim SmtpMail As New SmtpClient("smtp.live.com", 587)
+                            Dim SmtpMail As New SmtpClient(My.Settings.ZENRETIX_SM_Serveur_SMTP, 587)
                             SmtpMail.EnableSsl = True  'N'oubliez pas cette ligne sinon ça ne fonctionne pas
                             SmtpMail.Credentials = New NetworkCredential("expediteur@editeur.example", "<MOT_DE_PASSE_SMTP>")
                             SmtpMail.Send(message_utilisateur)
@@ -428,7 +428,7 @@ Partial Public Class Bienvenue
                             ' although they are still saved below.
                             message_utilisateur.Body = "INFORMATIONS CONCERNANT LA MISE A JOUR DE L'INSCRIPTION:" & vbCrLf & vbCrLf & "Nom: " & Me.TextBox_nom.Text & vbCrLf & "Prénom: " & Me.TextBox_prenom.Text & vbCrLf & "Version de Windows utilisée: " & Me.ComboBox_version_windows.Text & vbCrLf & "Optique d'utilisation: " & MaskedTextBox2.Text & vbCrLf & "Autorisation e-mailing: " & MaskedTextBox1.Text & vbCrLf & vbCrLf & vbCrLf & "INFORMATIONS CLIENT COMPLEMENTAIRES:" & vbCrLf & vbCrLf & "Version de l'application: " & String.Format("{0}", My.Application.Info.Version.ToString()) & vbCrLf & vbCrLf & "Envoyé par: [ " & Me.TextBox_mail.Text & " ]" & vbCrLf & "Clé produit enregistrée: [ " & My.Settings.ZENRETIX_SM_Licence_utilisation & " ]" & vbCrLf & "Adresse IP: [ " & SourceIP & " ]" & vbCrLf & "ID utilisateur temporaire: [ " & JourHeure2 & " ]" & vbCrLf & vbCrLf & "Inscription: Depuis écran de premier paramétrage" 'Ajout du corps de l'e-mail
                             message_utilisateur.To.Add(New System.Net.Mail.MailAddress("totalcare@editeur.example", "MAJ Inscription ZENRETIX Total Care"))
-                            Dim SmtpMail As New SmtpClient("smtp.live.com", 587)
+                            Dim SmtpMail As New SmtpClient(My.Settings.ZENRETIX_SM_Serveur_SMTP, 587)
                             SmtpMail.EnableSsl = True  'N'oubliez pas cette ligne sinon ça ne fonctionne pas
                             SmtpMail.Credentials = New NetworkCredential("expediteur@editeur.example", "<MOT_DE_PASSE_SMTP>")
                             ' Same STARTTLS setup and blocking behaviour as the other sends. On

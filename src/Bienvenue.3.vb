@@ -154,9 +154,10 @@ Partial Public Class Bienvenue
                 Msg.From = New MailAddress("controle_cleproduit@meteo-logiciel.example")
                 Msg.Body = "INFORMATIONS CONCERNANT L'INSCRIPTION CLE PRODUIT:" + vbNewLine + vbNewLine + "ID utilisateur temporaire: " + id_utilisateur + vbNewLine + "Clé produit: " + My.Settings.ZENRETIX_SM_Licence_utilisation + vbNewLine + "Adresse IP: " + SourceIP
                 Msg.To.Add(New MailAddress("totalcare@meteo-logiciel.example", "Inscription clé produit"))
-                Dim smpt As New SmtpClient("smtp.live.com", 587)
+                Dim smpt As New SmtpClient(My.Settings.ZENRETIX_SM_Serveur_SMTP, 587)
                 smpt.EnableSsl = True
                 smpt.Credentials = New System.Net.NetworkCredential("<SMTP_USER>", "<SMTP_PASSWORD>")
+                smpt.Send(Msg)
 
                 Msg.To.Clear()
                 Msg.Attachments.Clear()

@@ -30,15 +30,14 @@ Partial Public Class Bienvenue
     Friend WithEvents AxShockwaveFlash1 As AxShockwaveFlashObjects.AxShockwaveFlash
 
     Private osInfo As System.OperatingSystem
-    Private verif As String
+    Private verif As String = "0"
 
     Public Function GetAppData() As String
         Dim MonAppData As String
         MonAppData = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData
         ' Drops the last folder level of the per-user application data path, e.g.
-        ' "C:\Data\Prod\Ver" becomes "C:\Data\Prod". Throws ArgumentOutOfRangeException if the
-        ' path holds no backslash, because LastIndexOf returns -1.
-        Return (MonAppData.Remove(MonAppData.LastIndexOf("\")))
+        ' "C:\Data\Prod\Ver" becomes "C:\Data\Prod", with the platform's directory separator.
+        Return (MonAppData.Remove(MonAppData.LastIndexOf(IO.Path.DirectorySeparatorChar)))
     End Function
 
     ''' <summary>
@@ -130,7 +129,7 @@ Partial Public Class Bienvenue
     End Function
 
 
-    Private Sub Bienvenue_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Bienvenue_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         '*******************************************
         ' chargement du texte d'accueil
@@ -228,12 +227,12 @@ Partial Public Class Bienvenue
     End Sub
 
 
-    Private Sub Bienvenue_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Bienvenue_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         Dim resultéquitter As MsgBoxResult
 
-        ' The prompt appears only when verif is exactly "0". Any other value, Nothing included,
-        ' closes without asking.
+        ' verif is "0" from the wizard's start, so quitting asks first. The end step sets it to "1"
+        ' to close without asking.
         If verif = "0" Then
 
             resultéquitter = MsgBox("Êtes-vous sûr de vouloir quitter l'assistant de paramétrage de ZENRETIX Surveillance météorologique?" & vbCrLf & vbCrLf & "Si vous décidez de quitter l'assistant maintenant, l'application se fermera et l'assistant redémarrera au prochain démarrage.", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Fermeture de l'assistant de paramétrage")

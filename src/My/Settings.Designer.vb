@@ -1807,6 +1807,18 @@ Namespace My
                 Me("ZENRETIX_SM_Finalisation_ecran_accueil") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("smtp.live.com")>  _
+        Public Property ZENRETIX_SM_Serveur_SMTP() As String
+            Get
+                Return CType(Me("ZENRETIX_SM_Serveur_SMTP"),String)
+            End Get
+            Set
+                Me("ZENRETIX_SM_Serveur_SMTP") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
