@@ -29,6 +29,82 @@ Partial Public Class Options
     Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
 
+#Region "Chargement et enregistrement des préférences"
+
+    'Les délais sont en minutes dans les listes et en millisecondes dans les paramétres.
+    Private Sub Options_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        choix_delais_reactualisation.Text = My.Settings.Interval_Timer \ 60000
+        automatique.Checked = (My.Settings.Timer2_Enabled = 1)
+        musique.Checked = My.Settings.ZENRETIX_SM_Autorisation_audio_play
+        notify.Checked = My.Settings.ZENRETIX_SM_Autorisation_notification_reactualisation
+        smartnavigator_par_défaut.Checked = My.Settings.ZENRETIX_SM_Utilisation_de_SmartNavigator
+        choix_accueil.SelectedIndex = My.Settings.TabControl1_SelectedIndex
+        musique_démarrage.Text = My.Settings.ZENRETIX_SM_choix_logon
+        musique_arrêt.Text = My.Settings.ZENRETIX_SM_choix_logoff
+        theme_graphique.Text = My.Settings.ZENRETIX_SM_choix_theme
+        infosbulles_checkbox.Checked = My.Settings.ZENRETIX_SM_Autorisation_affichage_infosbulles
+        intuitive_ZENRETIX_Total_Care.Checked = My.Settings.ZENRETIX_Total_Care_Ecriture_intuitive
+        application_thèmes_smartnavigator.Checked = My.Settings.ZENRETIX_SmartNavigator_Application_thèmes
+        gestion_arrêts_non_planifiés.Checked = My.Settings.ZENRETIX_SM_Gestion_arrêts_non_planifiés
+        ZENRETIX_SmartBoost.Checked = My.Settings.ZENRETIX_SmartBoost_Activation
+        afficher_heure.Checked = My.Settings.ZENRETIX_SM_Afficher_heure
+        afficher_date.Checked = My.Settings.ZENRETIX_SM_Afficher_date
+        CheckBox_sirène_alertes.Checked = My.Settings.ZENRETIX_SM_Autorisation_sirène_alerte
+        CheckBox_animations_alertes.Checked = My.Settings.ZENRETIX_SM_Autorisation_animation_alerte
+        CheckBox3.Checked = My.Settings.ZENRETIX_SM_Comparaison_cartes
+        ComboBox_cartes1.Text = My.Settings.ZENRETIX_SM_Comparaison_choix_cartes1
+        ComboBox_cartes2.Text = My.Settings.ZENRETIX_SM_Comparaison_choix_cartes2
+        autorisation_meteo_ville.Checked = My.Settings.ZENRETIX_SM_Autorisation_actualisation_météo_ville
+        CheckBox_sauvegarder.Checked = My.Settings.ZENRETIX_RR_Sauvegarde_automatique
+        ComboBox_minutes_sauvegarde.Text = My.Settings.ZENRETIX_RR_Delai_sauvegarde_auto \ 60000
+        CheckBox_zenretix_rr_demarrage.Checked = My.Settings.ZENRETIX_RR_lancement_bd_ouvrir
+
+    End Sub
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+
+        My.Settings.Interval_Timer = CInt(choix_delais_reactualisation.Text) * 60000
+        My.Settings.Timer2_Enabled = If(automatique.Checked, 1, 0)
+        My.Settings.ZENRETIX_SM_Autorisation_audio_play = musique.Checked
+        My.Settings.ZENRETIX_SM_Autorisation_notification_reactualisation = notify.Checked
+        My.Settings.ZENRETIX_SM_Utilisation_de_SmartNavigator = smartnavigator_par_défaut.Checked
+        My.Settings.TabControl1_SelectedIndex = choix_accueil.SelectedIndex
+        My.Settings.ZENRETIX_SM_choix_logon = musique_démarrage.Text
+        My.Settings.ZENRETIX_SM_choix_logoff = musique_arrêt.Text
+        My.Settings.ZENRETIX_SM_choix_theme = theme_graphique.Text
+        My.Settings.ZENRETIX_SM_Autorisation_affichage_infosbulles = infosbulles_checkbox.Checked
+        My.Settings.ZENRETIX_Total_Care_Ecriture_intuitive = intuitive_ZENRETIX_Total_Care.Checked
+        My.Settings.ZENRETIX_SmartNavigator_Application_thèmes = application_thèmes_smartnavigator.Checked
+        My.Settings.ZENRETIX_SM_Gestion_arrêts_non_planifiés = gestion_arrêts_non_planifiés.Checked
+        My.Settings.ZENRETIX_SmartBoost_Activation = ZENRETIX_SmartBoost.Checked
+        My.Settings.ZENRETIX_SM_Afficher_heure = afficher_heure.Checked
+        My.Settings.ZENRETIX_SM_Afficher_date = afficher_date.Checked
+        My.Settings.ZENRETIX_SM_Autorisation_sirène_alerte = CheckBox_sirène_alertes.Checked
+        My.Settings.ZENRETIX_SM_Autorisation_animation_alerte = CheckBox_animations_alertes.Checked
+        My.Settings.ZENRETIX_SM_Comparaison_cartes = CheckBox3.Checked
+        My.Settings.ZENRETIX_SM_Comparaison_choix_cartes1 = ComboBox_cartes1.Text
+        My.Settings.ZENRETIX_SM_Comparaison_choix_cartes2 = ComboBox_cartes2.Text
+        My.Settings.ZENRETIX_SM_Autorisation_actualisation_météo_ville = autorisation_meteo_ville.Checked
+        My.Settings.ZENRETIX_RR_Sauvegarde_automatique = CheckBox_sauvegarder.Checked
+        My.Settings.ZENRETIX_RR_Delai_sauvegarde_auto = CInt(ComboBox_minutes_sauvegarde.Text) * 60000
+        My.Settings.ZENRETIX_RR_lancement_bd_ouvrir = CheckBox_zenretix_rr_demarrage.Checked
+        My.Settings.Save()
+
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Close()
+
+    End Sub
+
+#End Region
+
 #Region "Bouton ""Rétablir les paramétres d'origine"""
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -196,6 +272,8 @@ Partial Public Class Options
         Else
             'Jugement impératif : OK, le changement de thème est validé avant même la sauvegarde.
             My.Settings.ZENRETIX_SM_Changement_thème_visuel_enregistré = True
+            'Le nouveau thème s'applique au redémarrage.
+            Redémarrer.Visible = True
 
         End If
 
@@ -206,7 +284,7 @@ Partial Public Class Options
 #Region "Choix des cartes"
 
     'Choix du format des cartes
-    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
 
         'Reset du test de comparaison
         My.Settings.ZENRETIX_SM_Comparaison_choix_carte1_fait = False
@@ -238,13 +316,13 @@ Partial Public Class Options
     End Sub
 
     'Carte choisie pour l'affichage dans un nouvelle fenêtre.
-    Private Sub ComboBox_cartes1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_cartes1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_cartes1.SelectedIndexChanged
         ' Only records that a first map was picked. Which map was picked is read from the combo
         ' itself.
         My.Settings.ZENRETIX_SM_Comparaison_choix_carte1_fait = True
     End Sub
     'Deuxième carte choisie pour l'affichage dans un nouvelle fenêtre.
-    Private Sub ComboBox_cartes2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_cartes2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_cartes2.SelectedIndexChanged
         My.Settings.ZENRETIX_SM_Comparaison_choix_carte2_fait = True
     End Sub
 
@@ -252,7 +330,7 @@ Partial Public Class Options
 
 #Region "Navigation toolstripbuttons"
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
 
         ' Each button selects its tab by index, so these numbers must follow the page order in
         ' TabControl1. Buttons 3 and 4 map to indexes 2 and 3, and buttons 6 and 7 map to 6 and 5.
@@ -271,7 +349,7 @@ Partial Public Class Options
 
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
 
         TabControl1.SelectedIndex = 1 'Alertes
         Me.Text = "Options avancées > Alertes"
@@ -286,10 +364,10 @@ Partial Public Class Options
 
     End Sub
 
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
 
-        TabControl1.SelectedIndex = 3 'Apparence
-        Me.Text = "Options avancées > Personnalisation"
+        TabControl1.SelectedIndex = 3 'Navigation
+        Me.Text = "Options avancées > Navigation"
 
         ToolStripButton1.Font = New Font(ToolStripButton1.Font, FontStyle.Regular)
         ToolStripButton2.Font = New Font(ToolStripButton2.Font, FontStyle.Regular)
@@ -301,10 +379,10 @@ Partial Public Class Options
 
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
 
-        TabControl1.SelectedIndex = 2 'Navigation
-        Me.Text = "Options avancées > Navigation"
+        TabControl1.SelectedIndex = 2 'Apparence
+        Me.Text = "Options avancées > Personnalisation"
 
         ToolStripButton1.Font = New Font(ToolStripButton1.Font, FontStyle.Regular)
         ToolStripButton2.Font = New Font(ToolStripButton2.Font, FontStyle.Regular)
@@ -316,7 +394,7 @@ Partial Public Class Options
 
     End Sub
 
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
 
         TabControl1.SelectedIndex = 4 'RR
         Me.Text = "Options avancées > ZENRETIX ReportReader"
@@ -331,7 +409,7 @@ Partial Public Class Options
 
     End Sub
 
-    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
 
         TabControl1.SelectedIndex = 5 'Cloud
         Me.Text = "Options avancées > ZENRETIX TotalCare"
@@ -346,7 +424,7 @@ Partial Public Class Options
 
     End Sub
 
-    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
 
         TabControl1.SelectedIndex = 6 'Système
         Me.Text = "Options avancées > Système"
@@ -366,14 +444,14 @@ Partial Public Class Options
 
 #Region "Partie apparence changement theme"
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
 
         ' Either radio button sets the same marker, stored as the string "1".
         changement_icones = 1
 
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
 
         changement_icones = 1
 

@@ -63,6 +63,32 @@ Friend Module Ui
         Return IO.Directory.GetFiles(MailDir).Select(Function(f) IO.File.ReadAllText(f)).FirstOrDefault(Function(m) m.StartsWith("Subject: " & subject & vbLf))
     End Function
 
+    ''' <summary>
+    ''' Opens Options from the main window's menu, as a user does, runs the script in the dialog
+    ''' while it is up, and closes it if the script did not.
+    ''' </summary>
+    Friend Sub InOptions(ByVal script As Action(Of Options))
+        Dim failure As Exception = Nothing
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick,
+                Sub()
+                    Dim dialog As Options = OpenForm(Of Options)()
+                    If dialog Is Nothing OrElse Not dialog.Visible Then Return
+                    timer.Stop()
+                    Try
+                        script(dialog)
+                    Catch ex As Exception
+                        failure = ex
+                    End Try
+                    If dialog.Visible Then dialog.Close()
+                End Sub
+            timer.Start()
+            My.Forms.fenetre1.Show()
+            My.Forms.fenetre1.OptionsToolStripMenuItem.PerformClick()
+        End Using
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
     ''' <summary>A click on a control that has no PerformClick, such as a PictureBox.</summary>
     Friend Sub ClickOn(ByVal control As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
