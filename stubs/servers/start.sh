@@ -9,7 +9,7 @@ if [ ! -f tls/localhost.crt ]; then
     -addext "subjectAltName=DNS:localhost,IP:127.0.0.1" -keyout tls/localhost.key -out tls/localhost.crt 2>/dev/null
   if [ "$(id -u)" = 0 ]; then
     cp tls/localhost.crt /usr/local/share/ca-certificates/velleza-stand-in.crt
-    update-ca-certificates >/dev/null 2>&1
+    update-ca-certificates --fresh >/dev/null 2>&1
   fi
 fi
 exec node servers.js
