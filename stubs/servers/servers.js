@@ -32,7 +32,10 @@ const smtp = new SMTPServer({
     }, callback);
   },
 });
-smtp.listen(587, '127.0.0.1');
+// .ci/run waits for this line: both servers listen.
+let listening = 0;
+const ready = () => { if (++listening === 2) console.log('ready'); };
+smtp.listen(587, '127.0.0.1', ready);
 
 http.createServer((req, res) => {
   if (req.url.startsWith('/ip')) {
@@ -41,4 +44,4 @@ http.createServer((req, res) => {
     res.statusCode = 403;
     res.end();
   }
-}).listen(Number(process.env.HTTP_PORT || 8080), '127.0.0.1');
+}).listen(Number(process.env.HTTP_PORT || 8080), '127.0.0.1', ready);

@@ -19,6 +19,14 @@ Public Class BienvenueTests
         End Using
     End Sub
 
+    ''' <summary>Suivant on the registration step; a failed send's message is answered and fails the test.</summary>
+    Private Shared Sub SendRegistration(ByVal wizard As Bienvenue)
+        Using box As New MsgBoxAnswer(DialogResult.OK)
+            wizard.Suivant_Button.PerformClick()
+            Assert.Empty(box.Texts)
+        End Using
+    End Sub
+
     Private Shared Sub FillRegistration(ByVal wizard As Bienvenue, ByVal address As String)
         wizard.TextBox_nom.Text = "Dupont"
         wizard.TextBox_prenom.Text = "Jean"
@@ -140,7 +148,7 @@ Public Class BienvenueTests
         Next
         wizard.RadioButton2.Checked = True
         wizard.RadioButton4.Checked = True
-        wizard.Suivant_Button.PerformClick()
+        SendRegistration(wizard)
 
         Dim mail As String = ReceivedMail("Inscription à ZENRETIX Total Care")
         For Each line In {"Nom: Dupont", "Prénom: Jean", "Version de Windows utilisée: Windows 7", "Optique d'utilisation: Privée", "Autorisation e-mailing: Non", "A connu(e) EvroZa depuis: Internet >Plus précisément: Un forum météo", "Envoyé par: [ jean.dupont@exemple.example ]"}
@@ -186,7 +194,7 @@ Public Class BienvenueTests
         Assert.True(wizard.RadioButton1.Checked)
         Assert.True(wizard.RadioButton5.Checked)
         Assert.Equal("Ignorer la réactualisation", wizard.Button_ignorer.Text)
-        wizard.Suivant_Button.PerformClick()
+        SendRegistration(wizard)
 
         Dim mail As String = ReceivedMail("Mise à jour de l'inscription à ZENRETIX Total Care")
         For Each line In {"Nom: Martin", "Prénom: Claire", "Optique d'utilisation: Scolaire", "Autorisation e-mailing: Oui", "Envoyé par: [ claire.martin@exemple.example ]"}
