@@ -142,9 +142,9 @@ Partial Public Class Bienvenue
                         .Subject = "Rapport d'installation (Installation)"
                         .From = New System.Net.Mail.MailAddress("expediteur@editeur.example")
                         If My.Settings.ZENRETIX_Total_Care_Inscription = True Then
-                            ' Unlike the patch branch, only "1" is reported as an update here. A
-                            ' "3" set on tab 2 falls through to the full-registration body.
-                            If actualisation_inscription_ZENRETIX_Total_Care = "1" Then 'Cas 1 
+                            ' As in the patch branch, "1" and a "3" set on tab 2 are reported as
+                            ' an update.
+                            If actualisation_inscription_ZENRETIX_Total_Care = "1" Or actualisation_inscription_ZENRETIX_Total_Care = "3" Then 'Cas 1 
                                 Dim VDate2 As Date = Now
                                 Dim JourHeure2 As String = Nothing
                                 JourHeure2 = VDate2.ToString("o")
@@ -380,9 +380,9 @@ Partial Public Class Bienvenue
                             message_utilisateur.To.Clear()
                             message_utilisateur.Attachments.Clear()
                             Me.TextBox_mail.BackColor = Color.FromArgb(255, 102, 102)
-                            ' The Catch sets the warning flag, not the error flag. Whether the
-                            ' wizard leaves tab 2 after a failed send depends on the error flag's
-                            ' current value.
+                            ' The error flag keeps the wizard on tab 2 after a failed send. The
+                            ' warning flag lets Ignorer then skip the step without asking again.
+                            My.Settings.ZENRETIX_SM_Assistant_Inscription_Erreur = True
                             My.Settings.ZENRETIX_SM_Assistant_Inscription_Avertissement = True
                             Me.Cursor = Cursors.Arrow
                         End Try
@@ -470,6 +470,7 @@ Partial Public Class Bienvenue
                             message_utilisateur.To.Clear()
                             message_utilisateur.Attachments.Clear()
                             Me.TextBox_mail.BackColor = Color.FromArgb(255, 102, 102)
+                            My.Settings.ZENRETIX_SM_Assistant_Inscription_Erreur = True
                             My.Settings.ZENRETIX_SM_Assistant_Inscription_Avertissement = True
                             Me.Cursor = Cursors.Arrow
                         End Try
@@ -495,8 +496,8 @@ Partial Public Class Bienvenue
             ' This caption is what the test at the top of the method looks for on the next click.
             Suivant_Button.Text = "Fermer"
         ElseIf TabControl1.SelectedIndex = 2 Then
-            ' The error flag is True after a failed validation on this click, and then the wizard
-            ' stays on tab 2 with the red field shown.
+            ' The error flag is True after a failed validation or send on this click, and then
+            ' the wizard stays on tab 2 with the red field shown.
             If My.Settings.ZENRETIX_SM_Assistant_Inscription_Erreur = False Then
                 TabControl1.SelectedIndex = 3
                 'Mise a jour de la progression de la barre de progression

@@ -203,7 +203,7 @@ Partial Public Class Bienvenue
     Private Sub Button_ignorer_Click(sender As System.Object, e As System.EventArgs) Handles Button_ignorer.Click
         If My.Settings.ZENRETIX_SM_Assistant_Inscription_Avertissement = False Then
             If My.Settings.ZENRETIX_Total_Care_Inscription = False Then
-                Dim result = MsgBox("Cette inscription vous permettra une assistance client personnalisé, l'envoi de rapport de bug, d'avis de phénomènes dangeureux et bien plus..." + vbNewLine + vbNewLine + "Souhaitez-vous réellement ignorer votre inscription au programme ZENRETIX Total Care?", CType(MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBoxStyle), "Inscription au programme ZENRETIX Total Care")
+                Dim result = MsgBox("Cette inscription vous permettra une assistance client personnalisé, l'envoi de rapport de bug, d'avis de phénomènes dangeureux et bien plus..." + vbNewLine + vbNewLine + "Souhaitez-vous réellement ignorer votre inscription au programme ZENRETIX Total Care?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBoxStyle), "Inscription au programme ZENRETIX Total Care")
                 If result = vbNo Then
                     My.Settings.ZENRETIX_SM_Assistant_Inscription_Avertissement = True
                 Else
@@ -217,7 +217,7 @@ Partial Public Class Bienvenue
                     My.Settings.ZENRETIX_SM_Assistant_Inscription_Avertissement = True
                 End If
             Else
-                Dim result = MsgBox("La réactualisation de votre inscription à ZENRETIX Total Care nous permettra d'adapter notre suivi client et notre assistance en fonction de l'évolution de l'utilisation que vous faites de notre application." + vbNewLine + vbNewLine + "Souhaitez-vous réellement ignorer la réactualisation de votre inscription au programme ZENRETIX Total Care?", CType(MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBoxStyle), "Mise à jour d'inscription au programme ZENRETIX Total Care")
+                Dim result = MsgBox("La réactualisation de votre inscription à ZENRETIX Total Care nous permettra d'adapter notre suivi client et notre assistance en fonction de l'évolution de l'utilisation que vous faites de notre application." + vbNewLine + vbNewLine + "Souhaitez-vous réellement ignorer la réactualisation de votre inscription au programme ZENRETIX Total Care?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBoxStyle), "Mise à jour d'inscription au programme ZENRETIX Total Care")
                 If result = vbNo Then
                     My.Settings.ZENRETIX_SM_Assistant_Inscription_Avertissement = True
                 Else

@@ -42,7 +42,7 @@ Partial Public Class Bienvenue
 
     ''' <summary>
     ''' Returns Nothing for any platform other than Win32Windows and Win32NT, and for minor numbers
-    ''' not listed. For example, NT 6.2 matches neither case and returns Nothing.
+    ''' of NT 5 not listed.
     ''' </summary>
     Public Function getVersion() As String
         Dim retour As String = Nothing
@@ -54,15 +54,15 @@ Partial Public Class Bienvenue
         With osInfo
             Select Case .Platform
                 Case PlatformID.Win32Windows
-                    ' On the Win9x line only the minor number tells the releases apart (0, 10,
-                    ' 90).
+                    ' On the Win9x line the minor number tells the releases apart (0, 10, 90),
+                    ' and build 2222 marks Windows 98 Second Edition.
                     version = .Version.Minor
                     ' Juste pour anticiper:
                     If version = 0 Then
                         retour = "Windows 95"
                     ElseIf version = 10 Then
-                        verbuild = .Version.Revision
-                        If (verbuild.ToString = "2222A") Then
+                        verbuild = .Version.Build
+                        If verbuild = 2222 Then
                             retour = "Windows 98 Second Edition"
                         Else
                             retour = "Windows 98"
@@ -94,9 +94,11 @@ Partial Public Class Bienvenue
                                     retour = "Windows Vista"
                                 Case 1
                                     retour = "Windows 7"
+                                Case Else
+                                    retour = "Version de Windows non reconnue. Une mise à jour est peut-être nécessaire."
                             End Select
                         ' Only NT major versions above 6 (or below 3) reach this text. Unlisted
-                        ' minors of 5 and 6 return Nothing instead.
+                        ' minors of 5 return Nothing instead.
                         Case Else
                             retour = "Version de Windows non reconnue. Une mise à jour est peut-être nécessaire."
                     End Select

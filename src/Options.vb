@@ -114,16 +114,15 @@ Partial Public Class Options
         Dim reponse_effacer_tout_parametre As MsgBoxResult = MsgBox("La restauration des paramétres annulera toutes vos préférences et rétablira ceux d'origines." & vbCrLf & _
                                                                     "Note: L'exécution de ce processus n'aura aucune incidence sur votre inscription à ZENRETIX Total Care." & vbCrLf & vbCrLf & _
                                                                     "Souhaitez-vous réellement rétablir les paramétres d'origines de l'application?", _
-                                                                    CType(MsgBoxStyle.YesNo + MsgBoxStyle.Critical + _
+                                                                    CType(MsgBoxStyle.YesNo + _
                                                                           MsgBoxStyle.Question, MsgBoxStyle), _
                                                                     "Avertissement avant restauration des paramétres d'origines")
         Select Case reponse_effacer_tout_parametre
             Case = MsgBoxResult.Yes
 
                 theme_graphique.Text = "Thème Cloud (Version 6)"
-                ' Setting these texts can raise the SelectedIndexChanged handlers below, which can
-                ' flip musique and rewrite both sound combos. The order of these lines and of
-                ' musique.Checked decides which sounds end up selected.
+                ' Setting these texts can raise the SelectedIndexChanged handlers below, which
+                ' check musique when a sound is chosen.
                 musique_arrêt.Text = "Arrêt Cloud"
                 musique_démarrage.Text = "Démarrage Cloud"
                 choix_accueil.Text = "Bulletin de vigilance"
@@ -506,9 +505,9 @@ Partial Public Class Options
             musique_démarrage.Text = "Aucun son d'ouverture"
             modif_musique = 0
             musique_arrêt.Text = "Aucun son de fermeture"
-        Else
-            ' Re-checking the box picks the minimal start sound and still leaves the stop sound
-            ' off.
+        ElseIf musique_démarrage.Text = "Aucun son d'ouverture" And musique_arrêt.Text = "Aucun son de fermeture" Then
+            ' Checking the box while both sounds are off picks the minimal start sound. When a
+            ' sound chosen in a list checks it, the chosen sounds stay.
             musique_démarrage.Text = "Démarrage minimal"
             musique_arrêt.Text = "Aucun son de fermeture"
         End If

@@ -60,10 +60,12 @@ Public Class OptionsTests
                 Assert.False(dialog.notify.Checked)
                 Assert.True(My.Settings.ZENRETIX_SM_Commentaire_effectué)
 
+                dialog.musique.Checked = False
                 Using New MsgBoxAnswer(DialogResult.Yes)
                     dialog.Button1.PerformClick()
                 End Using
                 Assert.True(dialog.notify.Checked)
+                Assert.Equal(("Démarrage Cloud", "Arrêt Cloud"), (dialog.musique_démarrage.Text, dialog.musique_arrêt.Text))
                 Assert.Equal("15", dialog.choix_delais_reactualisation.Text)
                 Assert.Equal("Thème Cloud (Version 6)", dialog.theme_graphique.Text)
                 Assert.Equal("Bulletin de vigilance", dialog.choix_accueil.Text)
@@ -148,6 +150,9 @@ Public Class OptionsTests
 
                 dialog.musique_démarrage.SelectedIndex = 0
                 Assert.False(dialog.musique.Checked)
+                dialog.musique_arrêt.SelectedIndex = 2
+                Assert.True(dialog.musique.Checked)
+                Assert.Equal(("Aucun son d'ouverture", "Arrêt futuriste"), sounds())
                 dialog.musique_démarrage.SelectedIndex = 2
                 Assert.True(dialog.musique.Checked)
             End Sub)
