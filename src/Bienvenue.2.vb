@@ -10,12 +10,11 @@ Partial Public Class Bienvenue
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Despite its name, this handler is wired to Suivant_Button and drives the whole wizard. The
-    ''' blocks below run in order on every click. The tab-specific work (activation, registration,
-    ''' defaults) must run before the navigation chain near the end, because that chain changes
-    ''' SelectedIndex.
+    ''' Suivant drives the whole wizard. The blocks below run in order on every click. The
+    ''' tab-specific work (activation, registration, defaults) must run before the navigation chain
+    ''' near the end, because that chain changes SelectedIndex.
     ''' </summary>
-    Private Sub Cancel_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Suivant_Button.Click
+    Private Sub Suivant_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Suivant_Button.Click
         ' The button only reads "Fermer" after the last step has switched to tab 4. This branch
         ' therefore runs only from the final tab.
         If Suivant_Button.Text = "Fermer" Then
