@@ -224,16 +224,16 @@ Partial Public Class Bienvenue
                 ' Settings are saved before the file copy, so the defaults persist even if the
                 ' copy below fails.
                 My.Settings.Save()
-                Dim dossier2 = GetAppData()
+                Dim dossier = GetAppData()
                 ' CreateDirectory does nothing when the folder already exists, so it is needed
                 ' only on a first run.
-                System.IO.Directory.CreateDirectory(dossier2)
+                System.IO.Directory.CreateDirectory(dossier)
                 'Supprimer et copier le fichier de démarrage
                 Try
                     ' File.Copy without the overwrite flag throws if the target exists, so the old
                     ' file is deleted first. File.Delete does not throw when the file is missing.
-                    System.IO.File.Delete(dossier2 & "\settings.sms") 'Suppression fichier de préférence
-                    System.IO.File.Copy(Application.StartupPath & "\Ressources\Sauvegarde\settings.sms", dossier2 & "\settings.sms")
+                    System.IO.File.Delete(dossier & "\settings.sms") 'Suppression fichier de préférence
+                    System.IO.File.Copy(Application.StartupPath & "\Ressources\Sauvegarde\settings.sms", dossier & "\settings.sms")
                 Catch ex As Exception
                     ' A copy failure is shown to the user, but the wizard still advances to the
                     ' last tab.

@@ -191,7 +191,6 @@ Partial Public Class Bienvenue
         ' Does nothing if the folder already exists. It makes sure the settings path's folder is
         ' there on first run.
         IO.Directory.CreateDirectory(myPath)
-        Dim preferences As String = myPath & "\settings.sms"
         ' A missing settings file forces the "Non" answer and disables "Oui", so no import from an
         ' earlier version can be chosen.
         exists = System.IO.File.Exists(myPath & "\settings.sms")
@@ -255,8 +254,6 @@ Partial Public Class Bienvenue
 
             Else
 
-                resultéquitter = MsgBoxResult.No
-                resultéquitter = MsgBoxResult.No
                 ' Cancelling keeps the wizard open.
                 e.Cancel = True
 

@@ -114,11 +114,10 @@ Partial Public Class Options
         Dim reponse_effacer_tout_parametre As MsgBoxResult = MsgBox("La restauration des paramétres annulera toutes vos préférences et rétablira ceux d'origines." & vbCrLf & _
                                                                     "Note: L'exécution de ce processus n'aura aucune incidence sur votre inscription à ZENRETIX Total Care." & vbCrLf & vbCrLf & _
                                                                     "Souhaitez-vous réellement rétablir les paramétres d'origines de l'application?", _
-                                                                    CType(MsgBoxStyle.YesNo + _
-                                                                          MsgBoxStyle.Question, MsgBoxStyle), _
+                                                                    MsgBoxStyle.YesNo + MsgBoxStyle.Question, _
                                                                     "Avertissement avant restauration des paramétres d'origines")
         Select Case reponse_effacer_tout_parametre
-            Case = MsgBoxResult.Yes
+            Case MsgBoxResult.Yes
 
                 theme_graphique.Text = "Thème Cloud (Version 6)"
                 ' Setting these texts can raise the SelectedIndexChanged handlers below, which
